@@ -1,0 +1,3 @@
+Public Class form_progress
+
+End Class

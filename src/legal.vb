@@ -1,0 +1,3 @@
+Public Class legal
+
+End Class
