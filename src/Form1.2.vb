@@ -67,10 +67,10 @@ Partial Public Class Form1
 
         My.Computer.FileSystem.WriteAllText("C:\stampinup\web.dat", web_browser.DocumentText, False)
 
-        If My.Computer.FileSystem.FileExists("c:\stampinup\web2.dat") Then
+        If My.Computer.FileSystem.FileExists("C:\stampinup\web2.dat") Then
             ' The saved URL is read back as ASCII, which is only used for the substring test
             ' below.
-            filecontents = My.Computer.FileSystem.ReadAllText("c:\stampinup\web2.dat", System.Text.Encoding.ASCII)
+            filecontents = My.Computer.FileSystem.ReadAllText("C:\stampinup\web2.dat", System.Text.Encoding.ASCII)
             ' A final URL containing "Default" is taken to mean the store redirected away from the
             ' product page, which the message treats as an unknown product code.
             If filecontents.Contains("Default") Then
@@ -153,7 +153,7 @@ Partial Public Class Form1
         If My.Computer.FileSystem.FileExists("c:\stampinup\userbackground.dat") Then
             ' If a user background exists, it overwrites default.png on every load, so the user's
             ' choice always takes precedence.
-            My.Computer.FileSystem.CopyFile("c:\stampinup\userbackground.dat", "c:\stampinup\default.png", True)
+            My.Computer.FileSystem.CopyFile("c:\stampinup\userbackground.dat", "C:\stampinup\default.png", True)
         End If
         background = "C:\stampinup\default.png"
         ' default.png must exist by this point; otherwise Image.FromFile throws

@@ -397,7 +397,7 @@ Partial Public Class Form1
             End If
 
             If My.Computer.FileSystem.FileExists("C:\stampinup\info.dat") = True Then
-                My.Computer.FileSystem.RenameFile("c:\stampinup\info.dat", "infobackup.dat")
+                My.Computer.FileSystem.MoveFile("C:\stampinup\info.dat", "C:\stampinup\infobackup.dat")
                 MsgBox("Your existing login data has been backed up.")
             End If
 

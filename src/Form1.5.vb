@@ -4,7 +4,7 @@ Imports System.Text.RegularExpressions
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button10_Click(sender As Object, e As EventArgs)
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         Dim MainURL As String
         MainURL = "http://www.stampinup.com/ECWeb/ProductDetails.aspx?productID=" + txt_prodnum.Text + "&dbwsdemoid=" + txt_demoID.Text
         Dim counter As Integer = 0
@@ -46,14 +46,14 @@ Partial Public Class Form1
         scanstart.Text = ""
     End Sub
 
-    Private Sub btn_search_Click(sender As Object, e As EventArgs)
+    Private Sub btn_search_Click(sender As Object, e As EventArgs) Handles btn_search.Click
         search.searchterm.Text = ""
         search.searchresults.Items.Clear()
         search.Show()
         search.searchterm.Focus()
     End Sub
 
-    Private Sub Button9_Click(sender As Object, e As EventArgs)
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles btn_searchmain.Click
         search.searchterm.Text = ""
         search.searchresults.Items.Clear()
         search.Show()
@@ -61,18 +61,18 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub uploadhelp_MouseHover(sender As Object, e As EventArgs)
+    Private Sub uploadhelp_MouseHover(sender As Object, e As EventArgs) Handles uploadhelp.MouseHover, Button2.MouseHover
         uploadhelp.Text = "Remove selected item"
     End Sub
 
-    Private Sub uploadhelp_mouseleave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub uploadhelp_mouseleave(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.MouseLeave, Button3.MouseLeave
         uploadhelp.Text = ""
     End Sub
-    Private Sub uploadhlp(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub uploadhlp(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.MouseHover
         uploadhelp.Text = "Clear list"
     End Sub
 
-    Private Sub filesgohelp(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub filesgohelp(ByVal sender As Object, ByVal e As EventArgs) Handles Label23.MouseHover
         Dim tmpval As String = ""
         tmpval = serveraddress.Text.Replace("ftp://", "www.")
         wheredidfilesgo.Text = "The files get uploaded to:  " + vbCrLf + _
@@ -83,14 +83,14 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub tab_upload_Click(sender As Object, e As EventArgs)
+    Private Sub tab_upload_Click(sender As Object, e As EventArgs) Handles tab_upload.Click
     End Sub
 
-    Private Sub btn_feedback_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btn_feedback_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_feedback.Click
         feedback.Show()
     End Sub
 
-    Private Sub backgrndchange_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub backgrndchange_Click(ByVal sender As Object, ByVal e As EventArgs) Handles backgrndchange.Click
         Dim picdialog As OpenFileDialog
         Dim picfile As String = ""
         On Error GoTo L0
@@ -118,14 +118,14 @@ L0:
     End Sub
 
 
-    Private Sub SplitContainer1_Panel1_Paint(sender As Object, e As PaintEventArgs)
+    Private Sub SplitContainer1_Panel1_Paint(sender As Object, e As PaintEventArgs) Handles SplitContainer1.Paint
 
     End Sub
 
-    Private Sub changehelp(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub changehelp(ByVal sender As Object, ByVal e As EventArgs) Handles backgrndchange.MouseHover
         Label24.Text = "Best size is 300x700"
     End Sub
-    Private Sub changehelpx(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub changehelpx(ByVal sender As Object, ByVal e As EventArgs) Handles backgrndchange.MouseLeave
         Label24.Text = ""
     End Sub
     Private Function ValidateEmail() As Boolean
@@ -152,7 +152,7 @@ L0:
     End Function
 
 
-    Private Sub Button9_Click_1(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button9_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles btn_findonwebpage.Click
 
 
         clear_tabs()
@@ -169,16 +169,16 @@ L0:
     End Sub
 
 
-    Private Sub txt_url_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub txt_url_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txt_url.TextChanged
 
     End Sub
 
-    Private Sub txt_prodnum_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub txt_prodnum_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txt_prodnum.TextChanged
 
     End Sub
 
 
-    Private Sub webenter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub webenter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_url.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             btn_url.PerformClick()
@@ -186,13 +186,13 @@ L0:
 
     End Sub
 
-    Private Sub btn_urlreset_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btn_urlreset_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_urlreset.Click
         txt_url.Text = ""
         txt_url.Focus()
 
     End Sub
 
-    Private Sub btn_online_Click_1(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btn_online_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles btn_online.Click
         btn_offline.Visible = False
         btn_online.Visible = False
         Label25.Visible = False
@@ -237,7 +237,7 @@ L0:
 
     End Sub
 
-    Private Sub btn_offline_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btn_offline_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_offline.Click
 
 
         btn_offline.Visible = False
@@ -285,7 +285,7 @@ L0:
 
     End Sub
 
-    Private Sub Button9_Click_2(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button9_Click_2(ByVal sender As Object, ByVal e As EventArgs) Handles Button9.Click
         Dim index As Integer
         If Me.list_products.SelectedIndex = -1 Then
         ElseIf Me.list_products.SelectedIndex > 0 Then
@@ -296,7 +296,7 @@ L0:
         End If
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button11_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button11.Click
         Dim index As Integer
         If Me.list_products.SelectedIndex = -1 Then
         ElseIf Me.list_products.SelectedIndex < Me.list_products.Items.Count - 1 Then

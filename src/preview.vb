@@ -1,0 +1,3 @@
+Public Class preview
+
+End Class

@@ -1,0 +1,9 @@
+#!/bin/bash
+# Builds the program and starts it under the current DISPLAY, in the working folder run/.
+set -e
+cd "$(dirname "$0")"
+dotnet build src/StampGrab3.vbproj -nologo -v q
+mkdir -p run
+cd run
+[ -f 'C:\stampinup\default.png' ] || cp ../src/Resources/default.png 'C:\stampinup\default.png'
+exec mono ../src/bin/Debug/net48/StampGrab3.exe
