@@ -16,6 +16,9 @@ Partial Public Class Form1
     End Sub
 
     Sub clear_tabs()
+        ' Mono moves the focus out of a removed tab page onto the tab control, which then fails once it
+        ' has no pages; with the focus on the tab control itself nothing has to move.
+        mainpage.Focus()
         mainpage.TabPages.Remove(tab_login)
         mainpage.TabPages.Remove(tab_prodlinks)
         mainpage.TabPages.Remove(tab_weblinks)

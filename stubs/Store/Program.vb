@@ -40,8 +40,9 @@ Module Program
             While Not String.IsNullOrEmpty(header)
                 header = reader.ReadLine()
             End While
-            If requestLine Is Nothing Then Return
-            Dim target = requestLine.Split(" "c)(1)
+            Dim parts = If(requestLine, "").Split(" "c)
+            If parts.Length < 3 Then Return
+            Dim target = parts(1)
             Dim uri As Uri = Nothing
             If Not Uri.TryCreate(target, UriKind.Absolute, uri) Then
                 Reply(stream, "404 Not Found", "text/plain", Encoding.ASCII.GetBytes("not found"))
