@@ -291,7 +291,8 @@ L0:
         ElseIf Me.list_products.SelectedIndex > 0 Then
             index = Me.list_products.SelectedIndex - 1
             Me.list_products.Items.Insert(index, list_products.SelectedItem)
-            Me.list_products.Items.RemoveAt(list_products.SelectedIndex)
+            ' The moved item stands two below its copy; Mono's list does not shift the selection.
+            Me.list_products.Items.RemoveAt(index + 2)
             Me.list_products.SelectedIndex = index
         End If
     End Sub

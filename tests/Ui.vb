@@ -108,6 +108,24 @@ Friend NotInheritable Class Ui
                End Sub
     End Function
 
+    ' Presses the dialog's button with this text, as the file and folder dialogs have.
+    Friend Shared Function Pressed(text As String) As Action(Of Form)
+        Return Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
+    End Function
+
+    ' Types a path into the file dialog's file name box and opens it.
+    Friend Shared Function Chosen(file As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                   Pressed("Open")(f)
+               End Sub
+    End Function
+
+    ' Raises a control's event the way the mouse or keyboard would, through its On... method.
+    Friend Shared Sub Raise(target As Control, method As String, e As EventArgs)
+        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+    End Sub
+
     Friend Shared Function Click(Of T As Form)(setup As Action(Of T), button As Func(Of T, Button)) As Action(Of Form)
         Return Sub(f)
                    setup(CType(f, T))

@@ -69,7 +69,7 @@ Module Program
             Dim number = query("productID")
             If number Is Nothing OrElse Not Products.ContainsKey(number) Then
                 Dim redirect = "HTTP/1.1 302 Found" & vbCrLf & "Location: http://www.stampinup.com/ECWeb/Default.aspx" & vbCrLf &
-                    "Content-Length: 0" & vbCrLf & "Connection: close" & vbCrLf & vbCrLf
+                    "Content-Length: 0" & vbCrLf & "Connection: close" & vbCrLf & "Proxy-Connection: close" & vbCrLf & vbCrLf
                 Dim bytes = Encoding.ASCII.GetBytes(redirect)
                 stream.Write(bytes, 0, bytes.Length)
                 Return
@@ -119,7 +119,7 @@ Module Program
 
     Private Sub Reply(stream As Stream, status As String, type As String, body As Byte())
         Dim head = Encoding.ASCII.GetBytes("HTTP/1.1 " & status & vbCrLf & "Content-Type: " & type & vbCrLf &
-            "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
+            "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & "Proxy-Connection: close" & vbCrLf & vbCrLf)
         stream.Write(head, 0, head.Length)
         stream.Write(body, 0, body.Length)
     End Sub
