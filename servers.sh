@@ -3,7 +3,7 @@
 # folder; the FTP server's files land in $1/ftp and the mail in $1/mail.
 WORK="$(realpath "$1")"
 ROOT="$(dirname "$(realpath "${BASH_SOURCE[0]}")")"
-mkdir -p "$WORK/ftp" "$WORK/mail"
+mkdir -p "$WORK/ftp"
 dotnet build "$ROOT/stubs/Store/Store.vbproj" -nologo -v q > /dev/null
 dotnet build "$ROOT/stubs/mono-webkit/mono-webkit.vbproj" -nologo -v q > /dev/null
 mono "$ROOT/stubs/Store/bin/Debug/net48/Store.exe" 18080 > "$WORK/store.log" 2>&1 &

@@ -121,12 +121,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Each entry is built as folder, then "\", then the file name, for example "C:\pics" and
-    ''' "a.png" give "C:\pics\a.png". An empty array adds nothing.
+    ''' Each entry is built as folder, then the system's separator, then the file name, for example
+    ''' "C:\pics" and "a.png" give "C:\pics\a.png" on Windows. An empty array adds nothing.
     ''' </summary>
     Public Sub populate_uploadlist(ByVal selectedfiles() As System.IO.FileInfo, ByVal foldername As String)
         For Each fi As System.IO.FileInfo In selectedfiles
-            upload_list.Items.Add(foldername + "\" + fi.Name)
+            upload_list.Items.Add(foldername + System.IO.Path.DirectorySeparatorChar + fi.Name)
         Next
     End Sub
 
