@@ -4,7 +4,7 @@
 set -e
 cd "$(dirname "$0")"
 dotnet build src/StampGrab3.vbproj -nologo -v q
-mkdir -p run
+mkdir -p 'run/C:\stampinup'
 source ./servers.sh run
 cd run
 [ -f 'C:\stampinup\default.png' ] || cp ../src/Resources/default.png 'C:\stampinup\default.png'

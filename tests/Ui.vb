@@ -53,7 +53,7 @@ Friend NotInheritable Class Ui
     ' of the message boxes answered. Every answer must have been used.
     Friend Shared Function Run(body As Action, ParamArray dialogAnswers As Action(Of Form)()) As List(Of String)
         Dim texts As List(Of String) = Nothing
-        marshal.Invoke(CType(
+        Dim running = marshal.BeginInvoke(CType(
             Sub()
                 answers.Clear()
                 messages.Clear()
@@ -65,6 +65,10 @@ Friend NotInheritable Class Ui
                 texts = New List(Of String)(messages)
                 Assert.True(answers.Count = 0, "dialogs not opened: " & answers.Count & "; messages: " & String.Join(" | ", texts))
             End Sub, MethodInvoker))
+        If Not running.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(2)) Then
+            Throw New TimeoutException("the step did not end; messages: " & String.Join(" | ", messages))
+        End If
+        marshal.EndInvoke(running)
         Return texts
     End Function
 
