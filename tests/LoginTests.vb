@@ -80,6 +80,17 @@ Public Class LoginTests
                           End Sub, Unlock("secret1"), Ui.Ok)
         ' Loading goes on to Continue, which ends at the license list's refusal.
         Assert.Equal({"Your login information is incorrect.  You must correct it."}, messages)
+
+        Ui.Run(Sub()
+                   File.WriteAllLines("C:\stampinup\prefs.dat", {"color1=#ff0000", "color2=#00ff00", "opentablinkin=sametab", "openimagelinkin=newtab"})
+                   Ui.Main.chk_textsametab.Checked = False
+                   Ui.Main.chk_imagenewtab.Checked = False
+                   Ui.Main.btn_loaddata.PerformClick()
+                   Assert.Equal(Drawing.Color.FromArgb(255, 0, 0).ToArgb(), Ui.Main.color_textlink.BackColor.ToArgb())
+                   Assert.Equal(Drawing.Color.FromArgb(0, 255, 0).ToArgb(), Ui.Main.color_visited.BackColor.ToArgb())
+                   Assert.True(Ui.Main.chk_textsametab.Checked)
+                   Assert.True(Ui.Main.chk_imagenewtab.Checked)
+               End Sub, Unlock("secret1"), Ui.Ok)
     End Sub
 
     <Fact>

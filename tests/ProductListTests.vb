@@ -128,6 +128,21 @@ Public Class ProductListTests
     End Sub
 
     <Fact>
+    Public Sub AddressBoxGoesToTheTypedPageOnEnterAndIsReset()
+        Ui.Run(Sub()
+                   LinkTests.ShowProducts()
+                   Ui.Main.btn_findonwebpage.PerformClick()
+                   Ui.Main.txt_url.Text = "www.stampinup.com/ECWeb/ProductDetails.aspx?productID=131844"
+                   Ui.Raise(Ui.Main.txt_url, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                   Assert.Equal("http://www.stampinup.com/ECWeb/ProductDetails.aspx?productID=131844", Ui.Main.txt_url.Text)
+                   Assert.Equal(Ui.Main.txt_url.Text, Ui.Main.web_browser.Url.ToString())
+                   Assert.Contains("Paper Snips", Ui.Main.web_browser.DocumentText)
+                   Ui.Main.btn_urlreset.PerformClick()
+                   Assert.Equal("", Ui.Main.txt_url.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RangeScanAddsTheKnownProductsInTheRangeAndWritesThemToAFile()
         Ui.Run(Sub()
                    LinkTests.ShowProducts()
