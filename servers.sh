@@ -8,7 +8,7 @@ dotnet build "$ROOT/stubs/Store/Store.vbproj" -nologo -v q > /dev/null
 dotnet build "$ROOT/stubs/mono-webkit/mono-webkit.vbproj" -nologo -v q > /dev/null
 mono "$ROOT/stubs/Store/bin/Debug/net48/Store.exe" 18080 > "$WORK/store.log" 2>&1 &
 PIDS="$!"
-/usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 2121 -w -d "$WORK/ftp" -u username -P password > "$WORK/ftp.log" 2>&1 &
+/usr/bin/python3 "$ROOT/stubs/ftpserver.py" "$WORK/ftp" > "$WORK/ftp.log" 2>&1 &
 PIDS="$PIDS $!"
 /usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:25 -c aiosmtpd.handlers.Mailbox "$WORK/mail" > "$WORK/smtp.log" 2>&1 &
 PIDS="$PIDS $!"

@@ -33,14 +33,19 @@ Public Class ServerTests
         Assert.Equal("ftpverify", File.ReadAllText(verify))
     End Sub
 
+    ' Five pictures: a program may hold two connections to one server unless its settings allow
+    ' more (App.config, which the test project takes as its own), and GetImage keeps each open.
     <Fact>
     Public Sub ProductTableWithServerFetchesEachPictureAndUploadsIt()
-        File.Delete(Path.Combine(FtpFolder, "119868S.jpg"))
+        Dim numbers = {"119868", "126185", "131844", "133773", "138323"}
         Dim table As String = Nothing
         Ui.Run(Sub()
                    FtpMode()
-                   File.Delete("C:\stampinup\119868S.jpg")
-                   LinkTests.ShowProducts("119868:  9.95: 8.50: 7.00: Classic Stampin' Pad")
+                   For Each n In numbers
+                       File.Delete(Path.Combine(FtpFolder, n & "S.jpg"))
+                       File.Delete("C:\stampinup\" & n & "S.jpg")
+                   Next
+                   LinkTests.ShowProducts(numbers.Select(Function(n) n & ":  9.95: 8.50: 7.00: Product " & n).ToArray())
                    Ui.Main.Button7.PerformClick()
                    table = Clipboard.GetText()
                    Assert.True(File.Exists("C:\stampinup\119868S.jpg"))
@@ -51,8 +56,11 @@ Public Class ServerTests
                                         End Sub, Function(d) d.Button8),
                Ui.Ok)
         Assert.Contains("<em>My picks</em>", table)
-        Assert.Contains("src=""http://127.0.0.1:2121/119868S.jpg""", table)
-        Assert.Equal(New Drawing.Size(100, 100), Drawing.Image.FromFile(Path.Combine(FtpFolder, "119868S.jpg")).Size)
+        Assert.Equal(5, table.Split({"class=""product-container"""}, StringSplitOptions.None).Length - 1)
+        For Each n In numbers
+            Assert.Contains("src=""http://127.0.0.1:2121/" & n & "S.jpg""", table)
+            Assert.Equal(New Drawing.Size(100, 100), Drawing.Image.FromFile(Path.Combine(FtpFolder, n & "S.jpg")).Size)
+        Next
     End Sub
 
     <Fact>
@@ -118,11 +126,11 @@ Public Class ServerTests
     End Sub
 
     <Fact>
-    Public Sub PlainTextMailsTheLocalServerAndFtpFileCheckFindsNoMissingFile()
-        ' The FTP server answers SIZE only in binary mode, which the check never asks for, so it
-        ' cannot tell a file that is there here; it does tell one that is not.
+    Public Sub PlainTextMailsTheLocalServerAndFtpFileCheckTellsWhetherAFileIsThere()
+        File.WriteAllText(Path.Combine(FtpFolder, "there.txt"), "there")
         Ui.Run(Sub()
                    Ui.Main.PlainText()
+                   Assert.True(Ui.Main.CheckIfFtpFileExists(LoginTests.FtpAddress & "there.txt"))
                    Assert.False(Ui.Main.CheckIfFtpFileExists(LoginTests.FtpAddress & "nothere.txt"))
                End Sub)
         Dim mails = Directory.GetFiles(Path.Combine(Ui.Work, "mail", "new"))
