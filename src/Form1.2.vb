@@ -17,8 +17,13 @@ Partial Public Class Form1
         Dim ImgRequest As HttpWebRequest = WebRequest.Create(URL)
         Dim ImgResponse As HttpWebResponse = ImgRequest.GetResponse
         If ImgRequest.HaveResponse AndAlso ImgResponse.StatusCode = HttpStatusCode.OK Then
-            Image = System.Drawing.Image.FromStream(ImgResponse.GetResponseStream)
+            ' Read into memory, since an image keeps reading the stream it was made from, so that
+            ' the response can be closed and its connection freed.
+            Dim ImgData As New MemoryStream
+            ImgResponse.GetResponseStream.CopyTo(ImgData)
+            Image = System.Drawing.Image.FromStream(ImgData)
         End If
+        ImgResponse.Close()
         Return Image
     End Function
     Public Sub PlainText()
@@ -149,6 +154,7 @@ Partial Public Class Form1
             ' Only the first line of the file is used as the image phrase.
             linktoimage.imageheader.Text = readimageheader.ReadLine
             loadedimageheader.Text = linktoimage.imageheader.Text
+            readimageheader.Close()
         End If
         If My.Computer.FileSystem.FileExists("c:\stampinup\userbackground.dat") Then
             ' If a user background exists, it overwrites default.png on every load, so the user's
@@ -157,8 +163,13 @@ Partial Public Class Form1
         End If
         background = "C:\stampinup\default.png"
         ' default.png must exist by this point; otherwise Image.FromFile throws
-        ' FileNotFoundException.
-        SplitContainer1.Panel1.BackgroundImage = Image.FromFile(background)
+        ' FileNotFoundException. A copy is shown, so that default.png is not held open and the next
+        ' load can overwrite it; the picture shown before is released.
+        Dim oldbackground As Image = SplitContainer1.Panel1.BackgroundImage
+        Using loaded As Image = Image.FromFile(background)
+            SplitContainer1.Panel1.BackgroundImage = New Bitmap(loaded)
+        End Using
+        If oldbackground IsNot Nothing Then oldbackground.Dispose()
 
         Application.DoEvents()
 

@@ -393,17 +393,6 @@ Partial Public Class Form1
             MsgBox("Login information successfully saved")
             Exit Sub
         Else
-            'does a weird formatting thing, so it is easier to just delete the file
-            'epicfail when trying to open an ecrypted file for add, and there is an "F" in your password
-            If My.Computer.FileSystem.FileExists("C:\stampinup\infobackup.dat") = True Then
-                My.Computer.FileSystem.DeleteFile("C:\stampinup\infobackup.dat")
-            End If
-
-            If My.Computer.FileSystem.FileExists("C:\stampinup\info.dat") = True Then
-                My.Computer.FileSystem.MoveFile("C:\stampinup\info.dat", "C:\stampinup\infobackup.dat")
-                MsgBox("Your existing login data has been backed up.")
-            End If
-
             Dim masterpass As String = InputBox("Password protect your information.   For security purposes, it cannot be recovered if forgotten.")
 
             'verify params
@@ -417,6 +406,16 @@ Partial Public Class Form1
                 Exit Sub
             End If
 
+            'does a weird formatting thing, so it is easier to just delete the file
+            'epicfail when trying to open an ecrypted file for add, and there is an "F" in your password
+            If My.Computer.FileSystem.FileExists("C:\stampinup\infobackup.dat") = True Then
+                My.Computer.FileSystem.DeleteFile("C:\stampinup\infobackup.dat")
+            End If
+
+            If My.Computer.FileSystem.FileExists("C:\stampinup\info.dat") = True Then
+                My.Computer.FileSystem.MoveFile("C:\stampinup\info.dat", "C:\stampinup\infobackup.dat")
+                MsgBox("Your existing login data has been backed up.")
+            End If
 
             'concatenate params
             Dim encr As New Simple3Des(masterpass)
@@ -574,11 +573,14 @@ Partial Public Class Form1
         request.Method = WebRequestMethods.Ftp.GetFileSize
         Try
             Dim response As FtpWebResponse = DirectCast(request.GetResponse(), FtpWebResponse)
+            response.Close()
         Catch ex As WebException
             Dim response As FtpWebResponse = DirectCast(ex.Response, FtpWebResponse)
-            If (FtpStatusCode.ActionNotTakenFileUnavailable = response.StatusCode) Then
+            If response IsNot Nothing AndAlso FtpStatusCode.ActionNotTakenFileUnavailable = response.StatusCode Then
                 Return False
             End If
+            ' Any other failure (no answer, a refused login) tells nothing of the file.
+            Throw
         End Try
         Return True
     End Function

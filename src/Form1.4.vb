@@ -299,7 +299,7 @@ skipftpverify:
             theprice = seperate(2)
             thesaleprice = Trim(seperate(3))
             theprodname = seperate(4)
-            targetnewtab = " target=&quote;_blank&quot;"
+            targetnewtab = " target=""_blank"""
 
             If textlink_inc_prodnum.Checked = True Then
                 itemline = " (" & theproduct & ")"
@@ -324,7 +324,7 @@ skipftpverify:
             End If
 
             ' dbwsdemoid carries the seller's ID from txt_demoID into every product link.
-            thelinkCode = "<a href=http://www.stampinup.com/ECWeb/ProductDetails.aspx" & "?productID=" & theproduct & "&dbwsdemoid=" & txt_demoID.Text & "><span style=&quot;color: #3366ff;&quot;>" & theprodname & itemline & pricingline & "</span></a>"
+            thelinkCode = "<a href=http://www.stampinup.com/ECWeb/ProductDetails.aspx" & "?productID=" & theproduct & "&dbwsdemoid=" & txt_demoID.Text & targetnewtab & "><span style=""color: #3366ff;"">" & theprodname & itemline & pricingline & "</span></a>"
 
             preview.ListBox1.Items.Add(thelinkCode)
 
@@ -378,7 +378,7 @@ skipftpverify:
             thesaleprice = Trim(seperate(3))
             theprodname = seperate(4)
 
-            targetnewtab = " target=&quote;_blank&quot;"
+            targetnewtab = " target='_blank'"
 
             Application.DoEvents()
 
@@ -404,7 +404,7 @@ skipftpverify:
 
             thepicture = "http" & Mid(serveraddress.Text, 4) & theproduct & "S.jpg"
 
-            thelinkCode = "[caption id='' align='alignleft' width='200']<a href='http://www.stampinup.com/ECWeb/ProductDetails.aspx" & "?productID=" & theproduct & "&amp;dbwsdemoid=" & txt_demoID.Text & "'><img class='size-full' " & "src='" & thepicture & "' width='200' height='200' /></a><b>" & theprodname & itemline & pricingline & "</b>[/caption]"
+            thelinkCode = "[caption id='' align='alignleft' width='200']<a href='http://www.stampinup.com/ECWeb/ProductDetails.aspx" & "?productID=" & theproduct & "&amp;dbwsdemoid=" & txt_demoID.Text & "'" & targetnewtab & "><img class='size-full' " & "src='" & thepicture & "' width='200' height='200' /></a><b>" & theprodname & itemline & pricingline & "</b>[/caption]"
 
             preview.ListBox1.Items.Add(thelinkCode)
 
@@ -477,7 +477,7 @@ skipftpverify:
                         End If
                     End If
 
-                    thelinkCode = "<a href=http://www.stampinup.com/ECWeb/ProductDetails.aspx" & "?productID=" & theproduct & "&dbwsdemoid=" & txt_demoID.Text & " target=""" & targetnewtab & """><span style=&quot;color: #3366ff;&quot;>" & theprodname & itemline & pricingline & "</span></a>"
+                    thelinkCode = "<a href=http://www.stampinup.com/ECWeb/ProductDetails.aspx" & "?productID=" & theproduct & "&dbwsdemoid=" & txt_demoID.Text & " target=""" & targetnewtab & """><span style=""color: #3366ff;"">" & theprodname & itemline & pricingline & "</span></a>"
 
                     preview.ListBox1.Items.Add(thelinkCode)
 
@@ -603,7 +603,7 @@ skipftpverify:
                     If mode.Text = "offline" Then
                         imagelinks = "http://www.stampinup.com/images/EC/" & theproduct & "S.jpg"
                     End If
-                    thelinkCode = "<div class=""product-container"" style=""float: left; margin-right: 20px; width: 155px; height: 220px; text-align: center; position: relative;""><div class=""product-image""><a style=""text-decoration: none; cursor: pointer; color: #16a085;"" href=""http://www.stampinup.com/ECWeb/ProductDetails.aspx" & "?productID=" & theproduct & "&amp;dbwsdemoid=" & txt_demoID.Text & """ target=""" & target & """><img style=""" & width & """ src=""" & imagelinks & """ alt="""" /></a></div><div class=""product-title""><span style=""color: " & acditionfont & ";"">" & theprodname & productcode & pricingline & "</div><div class=</div></div></div>"
+                    thelinkCode = "<div class=""product-container"" style=""float: left; margin-right: 20px; width: 155px; height: 220px; text-align: center; position: relative;""><div class=""product-image""><a style=""text-decoration: none; cursor: pointer; color: #16a085;"" href=""http://www.stampinup.com/ECWeb/ProductDetails.aspx" & "?productID=" & theproduct & "&amp;dbwsdemoid=" & txt_demoID.Text & """ target=""" & target & """><img style=""" & width & """ src=""" & imagelinks & """ alt="""" /></a></div><div class=""product-title""><span style=""color: " & acditionfont & ";"">" & theprodname & productcode & pricingline & "</span></div></div>"
 
                     finalresult = finalresult & vbCrLf & thelinkCode
                 Next
@@ -614,6 +614,11 @@ skipftpverify:
                     finalresult = finalresult & sidebarstart
                 End If
 
+
+                If linktoimage.chk_includeheader.Checked = True Then
+                    finalresult = "<p><span style=""color: #808080;""><em>" & imageheader.Text & "</em></span></p>" & vbCrLf & vbCrLf & vbCrLf & finalresult
+
+                End If
 
                 If mode.Text = "offline" Then
                     Clipboard.SetText(finalresult)
@@ -665,12 +670,9 @@ skipftpverify:
                         thepic = Nothing
                     End If
                 Next
+                myClient.Dispose()
 
                 Form2.uploadmsg.Text = "Ensuring the availability of the images.  The box below shows the progress."
-                If linktoimage.chk_includeheader.Checked = True Then
-                    finalresult = "<p><span style=""color: " & amper & """808080;""><em>" & imageheader.Text & "</em></span></p>" & vbCrLf & vbCrLf & vbCrLf & finalresult
-
-                End If
                 'now that all the pictures are in the stampinup folder, we can upload them to the wordpress server
                 'we determine the picture from "the product code"
                 'so, for example, the product code for the product image is 127466

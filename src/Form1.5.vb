@@ -19,8 +19,10 @@ Partial Public Class Form1
 
 
 
-        scan_start = Me.scanstart.Text
-        scan_end = Me.scanend.Text
+        If Not Integer.TryParse(Me.scanstart.Text, scan_start) OrElse Not Integer.TryParse(Me.scanend.Text, scan_end) Then
+            msg_proderror.Text = "Enter the first and the last product code of the scan."
+            Exit Sub
+        End If
 
 
 

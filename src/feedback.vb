@@ -13,7 +13,9 @@ Public Class feedback
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' The address is read from the default Form1 instance's text box when clicked.
-        OpenEmail(Form1.txt_wordpress.Text, "Comment on StampgGrab")
+        If Not OpenEmail(Form1.txt_wordpress.Text, "Comment on StampgGrab") Then
+            MsgBox("Your e-mail program could not be opened.")
+        End If
 
     End Sub
 

@@ -206,7 +206,7 @@ Partial Class linktotext
         Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 20.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.InactiveCaptionText
-        Me.CancelButton = Me.btn_textformat
+        Me.CancelButton = Me.Button1
         Me.ClientSize = New System.Drawing.Size(1224, 685)
         Me.ControlBox = False
         Me.Controls.Add(Me.Panel1)
@@ -445,7 +445,7 @@ Partial Class linktotext
             Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 20.0!)
             Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
             Me.BackColor = System.Drawing.SystemColors.InactiveCaptionText
-            Me.CancelButton = Me.btn_textformat
+            Me.CancelButton = Me.Button1
             Me.ClientSize = New System.Drawing.Size(1224, 685)
             Me.ControlBox = False
             Me.Controls.Add(Me.Panel1)

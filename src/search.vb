@@ -12,7 +12,8 @@ Public Class search
         While Not EOF(1)
             textbuf = LineInput(1)
             words = textbuf.Split(delimiter)
-            ' Each data line needs at least three "|" fields, or this index throws.
+            ' A line with fewer than three "|" fields, such as a blank line, holds no product.
+            If words.Length < 3 Then Continue While
             searchresult = words(0) & " - " & LCase(words(2))
             catalog.Items.Add(searchresult)
         End While
@@ -68,7 +69,7 @@ Public Class search
         msg_search.Text = "ADDING ITEM"
         ' Paints "ADDING ITEM" before the add runs.
         Me.Refresh()
-        If searchresults.SelectedItems.Count = 1 Then
+        If searchresults.SelectedItems.Count = 1 AndAlso searchresults.SelectedItem.ToString <> "No matches for your search." Then
             ' The first six characters are taken as the product number, so field 0 must be exactly
             ' six characters wide.
             prodnum = Microsoft.VisualBasic.Left(searchresults.SelectedItem.ToString, 6)

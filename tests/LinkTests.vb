@@ -32,7 +32,7 @@ Public Class LinkTests
                    Assert.False(Ui.Main.chk_textnewtab.Checked)
                    Dim links = Clipboard.GetText().Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
                    Assert.Equal(Ui.Forms.preview.ListBox1.Items.Cast(Of String)(), links)
-                   Assert.Equal("<a href=http://www.stampinup.com/ECWeb/ProductDetails.aspx?productID=123456&dbwsdemoid=7654321 target=""_self""><span style=&quot;color: #3366ff;&quot;> Ink Pad (123456)  SALE!  $7.00</span></a>", links(0))
+                   Assert.Equal("<a href=http://www.stampinup.com/ECWeb/ProductDetails.aspx?productID=123456&dbwsdemoid=7654321 target=""_self""><span style=""color: #3366ff;""> Ink Pad (123456)  SALE!  $7.00</span></a>", links(0))
                    Assert.Contains(" Paper (654321)    $4.50</span>", links(1))
                    Assert.Equal(2, links.Length)
                End Sub)
@@ -70,7 +70,7 @@ Public Class LinkTests
         Assert.Contains("src=""http://www.stampinup.com/images/EC/123456S.jpg""", table)
         Assert.Contains("href=""http://www.stampinup.com/ECWeb/ProductDetails.aspx?productID=123456&amp;dbwsdemoid=7654321"" target=""_blank""", table)
         Assert.Contains("width: 120px;", table)
-        Assert.Contains(" Ink Pad (123456)  SALE!  $7.00</div>", table)
+        Assert.Contains(" Ink Pad (123456)  SALE!  $7.00</span></div></div>", table)
         Assert.Contains("<span style=""color: #16A085;"">product table created using StampGrab", table)
 
         Ui.Run(Sub()
@@ -86,7 +86,7 @@ Public Class LinkTests
                                             d.chk_sglink.Checked = False
                                         End Sub, Function(d) d.Button8),
                Ui.Ok)
-        Assert.Contains(""">  Ink Pad</div>", table.Replace(""">" & " Ink Pad", """>  Ink Pad"))
+        Assert.Contains(""">  Ink Pad</span></div></div>", table.Replace(""">" & " Ink Pad", """>  Ink Pad"))
         Assert.DoesNotContain("$", table)
         Assert.Contains("target=""_self""", table)
         Assert.Contains("width: 200px;", table)

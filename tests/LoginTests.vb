@@ -111,7 +111,7 @@ Public Class LoginTests
     End Sub
 
     <Fact>
-    Public Sub SavingRefusesShortPasswordsAndKeepsTheLastDataAsBackup()
+    Public Sub SavingRefusesShortPasswordsAndKeepsTheSavedDataAndTheLastBackup()
         Dim messages = Ui.Run(Sub()
                                   ForgetSavedData()
                                   PickMode(Ui.Main.btn_online)
@@ -123,14 +123,13 @@ Public Class LoginTests
                                   Assert.Equal(first, File.ReadAllText("C:\stampinup\infobackup.dat"))
                                   Dim second = File.ReadAllText("C:\stampinup\info.dat")
                                   Ui.Main.btn_savedata.PerformClick()
-                                  Assert.Equal(second, File.ReadAllText("C:\stampinup\infobackup.dat"))
-                                  Assert.False(File.Exists("C:\stampinup\info.dat"))
                                   Ui.Main.btn_savedata.PerformClick()
-                              End Sub, Ui.Typed("secret1"), Ui.Ok, Ui.Ok, Ui.Typed("secret2"), Ui.Ok,
-                              Ui.Ok, Ui.Typed("short"), Ui.Ok, Ui.Typed(""), Ui.Ok)
+                                  Assert.Equal(second, File.ReadAllText("C:\stampinup\info.dat"))
+                                  Assert.Equal(first, File.ReadAllText("C:\stampinup\infobackup.dat"))
+                              End Sub, Ui.Typed("secret1"), Ui.Ok, Ui.Typed("secret2"), Ui.Ok, Ui.Ok,
+                              Ui.Typed("short"), Ui.Ok, Ui.Typed(""), Ui.Ok)
         Assert.Equal({Saved, "Your existing login data has been backed up.", Saved,
-                      "Your existing login data has been backed up.", "The password must be at least 6 characters long.",
-                      "You must enter a password"}, messages)
+                      "The password must be at least 6 characters long.", "You must enter a password"}, messages)
     End Sub
 
     <Fact>

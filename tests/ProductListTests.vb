@@ -86,6 +86,7 @@ Public Class ProductListTests
                    Ui.Main.btn_login.PerformClick()
                    Ui.Main.btn_offline.PerformClick()
                    LinkTests.ShowProducts()
+                   File.AppendAllText("C:\stampinup\siucatalog.dat", vbCrLf)
                    Ui.Main.btn_searchmain.PerformClick()
                    Dim s = Ui.Forms.search
                    Assert.True(s.Visible)
@@ -143,16 +144,20 @@ Public Class ProductListTests
     End Sub
 
     <Fact>
-    Public Sub RangeScanAddsTheKnownProductsInTheRangeAndWritesThemToAFile()
+    Public Sub RangeScanAddsTheKnownProductsInTheRangeAndWritesThemToAFileAndNeedsARange()
         Ui.Run(Sub()
                    LinkTests.ShowProducts()
                    Ui.Main.Button10.Visible = True
                    Ui.Main.scanstart.Text = "131840"
                    Ui.Main.scanend.Text = "131850"
                    Ui.Main.Button10.PerformClick()
-                   Ui.Main.Button10.Visible = False
                    Assert.Equal({SnipsLine}, Items())
                    Assert.Equal({SnipsLine}, File.ReadAllLines("C:\stampinup\ 131840 131850"))
+                   ' The scan empties both fields, so a second click has no range.
+                   Ui.Main.Button10.PerformClick()
+                   Ui.Main.Button10.Visible = False
+                   Assert.Equal("Enter the first and the last product code of the scan.", Ui.Main.msg_proderror.Text)
+                   Assert.Equal({SnipsLine}, Items())
                End Sub)
     End Sub
 End Class
