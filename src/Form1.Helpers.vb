@@ -13,7 +13,7 @@ Partial Public Class Form1
     Public Function GetImage(ByVal URL As String) As Image
         ' The bundled "image1" resource is returned unless the request reports a response with
         ' status 200 OK.
-        Dim Image As Image = My.Resources.ResourceManager.GetObject("image1")
+        Dim picture As Image = My.Resources.ResourceManager.GetObject("image1")
         Dim ImgRequest As HttpWebRequest = WebRequest.Create(URL)
         Dim ImgResponse As HttpWebResponse = ImgRequest.GetResponse
         If ImgRequest.HaveResponse AndAlso ImgResponse.StatusCode = HttpStatusCode.OK Then
@@ -21,10 +21,10 @@ Partial Public Class Form1
             ' the response can be closed and its connection freed.
             Dim ImgData As New MemoryStream
             ImgResponse.GetResponseStream.CopyTo(ImgData)
-            Image = System.Drawing.Image.FromStream(ImgData)
+            picture = Image.FromStream(ImgData)
         End If
         ImgResponse.Close()
-        Return Image
+        Return picture
     End Function
     Public Sub PlainText()
         Dim mail As New MailMessage()
@@ -44,14 +44,14 @@ Partial Public Class Form1
 
         Dim pattern As String
         Dim title As MatchCollection
-        Dim price As MatchCollection
-        Dim preview_price As MatchCollection
-        Dim previewcurrency_price As MatchCollection
+        Dim sale_prices As MatchCollection
+        Dim current_prices As MatchCollection
+        Dim standard_prices As MatchCollection
 
-        Dim foundprice As Match
-        Dim founderror As Match
+        Dim foundstandard As Match
+        Dim foundsale As Match
 
-        Dim foundprevious As Match
+        Dim foundcurrent As Match
         Dim source As String
         Dim standard_price As String = ""
         Dim current_price As String = ""
@@ -87,10 +87,10 @@ Partial Public Class Form1
 
                 ' Each pattern's (.*) is greedy and "." stops at a line break, so a capture runs
                 ' to the last "<" on the same line and may include nested markup.
-                previewcurrency_price = Regex.Matches(filecontents, "ctl00_MainContentContainer_lblItemPrice"">\$(.*)<")
-                preview_price = Regex.Matches(filecontents, "nonSalePrice"">\$(.*)<")
+                standard_prices = Regex.Matches(filecontents, "ctl00_MainContentContainer_lblItemPrice"">\$(.*)<")
+                current_prices = Regex.Matches(filecontents, "nonSalePrice"">\$(.*)<")
                 ' Matching is case-sensitive, so "salePrice" does not match inside "nonSalePrice".
-                price = Regex.Matches(filecontents, "salePrice"">\$(.*)<")
+                sale_prices = Regex.Matches(filecontents, "salePrice"">\$(.*)<")
 
                 ' When there are several matches, the last one wins. When there are none, the
                 ' field stays empty.
@@ -98,19 +98,19 @@ Partial Public Class Form1
                     prod_title = foundtitle.Groups(1).Value
                 Next
 
-                For Each foundprice In previewcurrency_price
-                    standard_price = foundprice.Groups(1).Value
+                For Each foundstandard In standard_prices
+                    standard_price = foundstandard.Groups(1).Value
                 Next
-                For Each foundprevious In preview_price
+                For Each foundcurrent In current_prices
                     ' Captures that contain "span" are skipped because they hold nested markup
                     ' rather than a plain price.
-                    If foundprevious.Groups(1).Value.Contains("span") Then
+                    If foundcurrent.Groups(1).Value.Contains("span") Then
                     Else
-                        current_price = foundprevious.Groups(1).Value
+                        current_price = foundcurrent.Groups(1).Value
                     End If
                 Next
-                For Each founderror In price
-                    sale_price = founderror.Groups(1).Value
+                For Each foundsale In sale_prices
+                    sale_price = foundsale.Groups(1).Value
                 Next
 
                 ' Adds one line per product, for example "1234:  9.95: 8.50: 7.00: Ink Pad". Any

@@ -532,30 +532,27 @@ skipftpverify:
                 Dim cellrow As String = "<div style=""clear:both"" />"
                 Dim targetnew As String = "target=""_blank"""
                 Dim productcode As String = " (" & theproduct & ")"
-                Dim namepart As String = ""
                 Dim width As String = ""
-                Dim amper As String = "&"
                 Dim imagelinks As String = ""
-                Dim accordioncolor As Color
-                Dim acditioncolor As Color
-                Dim selectfont As String = ""
-                Dim acditionfont As String = ""
-                Dim accordioncolorwp As String = ""
-                Dim sidebarstart As String
+                Dim adcolor As Color
+                Dim titlecolor As Color
+                Dim titlecolorwp As String = ""
+                Dim adcolorwp As String = ""
+                Dim adlink As String
 
                 finalresult = ""
 
-                accordioncolor = linktoimage.adcolour.ForeColor
+                adcolor = linktoimage.adcolour.ForeColor
                 ' X2 writes each channel as two hex digits, so R=22, G=160, B=133 becomes
                 ' "#16A085".
-                accordioncolorwp = String.Format("#{0:X2}{1:X2}{2:X2}", accordioncolor.R, accordioncolor.G, accordioncolor.B)
+                adcolorwp = String.Format("#{0:X2}{1:X2}{2:X2}", adcolor.R, adcolor.G, adcolor.B)
 
-                sidebarstart = "<a href=""http://producttables.example/""" & targetnew & """><em><span style=""color: " & accordioncolorwp & ";"">product table created using StampGrab - find out more here</span></em> </a>"
+                adlink = "<a href=""http://producttables.example/""" & targetnew & """><em><span style=""color: " & adcolorwp & ";"">product table created using StampGrab - find out more here</span></em> </a>"
                 preview.ListBox1.Items.Clear()
 
 
-                acditioncolor = linktoimage.textsample.ForeColor
-                acditionfont = String.Format("#{0:X2}{1:X2}{2:X2}", acditioncolor.R, acditioncolor.G, acditioncolor.B)
+                titlecolor = linktoimage.textsample.ForeColor
+                titlecolorwp = String.Format("#{0:X2}{1:X2}{2:X2}", titlecolor.R, titlecolor.G, titlecolor.B)
 
                 For i As Integer = 0 To list_products.Items.Count - 1
 
@@ -603,7 +600,7 @@ skipftpverify:
                     If mode.Text = "offline" Then
                         imagelinks = "http://www.stampinup.com/images/EC/" & theproduct & "S.jpg"
                     End If
-                    thelinkCode = "<div class=""product-container"" style=""float: left; margin-right: 20px; width: 155px; height: 220px; text-align: center; position: relative;""><div class=""product-image""><a style=""text-decoration: none; cursor: pointer; color: #16a085;"" href=""http://www.stampinup.com/ECWeb/ProductDetails.aspx" & "?productID=" & theproduct & "&amp;dbwsdemoid=" & txt_demoID.Text & """ target=""" & target & """><img style=""" & width & """ src=""" & imagelinks & """ alt="""" /></a></div><div class=""product-title""><span style=""color: " & acditionfont & ";"">" & theprodname & productcode & pricingline & "</span></div></div>"
+                    thelinkCode = "<div class=""product-container"" style=""float: left; margin-right: 20px; width: 155px; height: 220px; text-align: center; position: relative;""><div class=""product-image""><a style=""text-decoration: none; cursor: pointer; color: #16a085;"" href=""http://www.stampinup.com/ECWeb/ProductDetails.aspx" & "?productID=" & theproduct & "&amp;dbwsdemoid=" & txt_demoID.Text & """ target=""" & target & """><img style=""" & width & """ src=""" & imagelinks & """ alt="""" /></a></div><div class=""product-title""><span style=""color: " & titlecolorwp & ";"">" & theprodname & productcode & pricingline & "</span></div></div>"
 
                     finalresult = finalresult & vbCrLf & thelinkCode
                 Next
@@ -611,7 +608,7 @@ skipftpverify:
                 finalresult = finalresult & cellrow
 
                 If linktoimage.chk_sglink.Checked = True Then
-                    finalresult = finalresult & sidebarstart
+                    finalresult = finalresult & adlink
                 End If
 
 
@@ -632,7 +629,6 @@ skipftpverify:
                 Dim webpage As String = ""
                 Dim myClient As New System.Net.WebClient()
                 Dim thepic As System.Drawing.Image
-                Dim result As String = ""
 
                 Application.DoEvents()
 
@@ -646,7 +642,6 @@ skipftpverify:
                     webpage = myClient.DownloadString(itemname)
 
                     itemname = "http://www.stampinup.com/images/EC/" & theproduct & "S.jpg"
-                    result = itemname
 
                     Form2.uploadmsg.Text = "Identifying the images ... now on : " & c & " of " & list_products.Items.Count
                     Form2.uploadedlist.Items.Add(list_products.Items(c))
@@ -655,7 +650,7 @@ skipftpverify:
                     Form2.Show()
                     Application.DoEvents()
 
-                    thepic = GetImage(result)
+                    thepic = GetImage(itemname)
 
                     Dim newpath As String
                     ' CreateDirectory does nothing when the folder already exists, so this is safe

@@ -305,9 +305,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btn_productadd_Click(sender As System.Object, e As System.EventArgs) Handles btn_productadd.Click
-        Dim expression As String = "^\d\d\d\d\d\d$"
-        Dim web2Location = ""
-        Dim currentFileLocation As String = "C:\stampinup\web2.dat"
         Dim link2 As String = "http://www.stampinup.com/ECWeb/ProductDetails.aspx?productID=" & txt_prodnum.Text & "&dbwsdemoid=" & txt_demoID.Text
         Dim command As String = "single add"
         Dim originallength As Integer = 0

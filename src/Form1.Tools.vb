@@ -55,7 +55,7 @@ Partial Public Class Form1
         search.searchterm.Focus()
     End Sub
 
-    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles btn_searchmain.Click
+    Private Sub btn_searchmain_Click(sender As Object, e As EventArgs) Handles btn_searchmain.Click
         search.searchterm.Text = ""
         search.searchresults.Items.Clear()
         search.Show()
@@ -75,10 +75,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub filesgohelp(ByVal sender As Object, ByVal e As EventArgs) Handles Label23.MouseHover
-        Dim tmpval As String = ""
-        tmpval = serveraddress.Text.Replace("ftp://", "www.")
+        Dim revftp As String = ""
+        revftp = serveraddress.Text.Replace("ftp://", "www.")
         wheredidfilesgo.Text = "The files get uploaded to:  " + vbCrLf + _
-            tmpval + vbCrLf + _
+            revftp + vbCrLf + _
             vbCrLf + "For a video tutorial on how to use these files in Wordpress," + _
         vbCrLf + "please visit vendor-site.example and navigate to Tutorials."
 
@@ -138,9 +138,9 @@ L0:
         Or RegexOptions.Compiled _
         Or RegexOptions.IgnorePatternWhitespace _
         Or RegexOptions.CultureInvariant)
-        Dim strValue As Boolean = RegexObj.IsMatch(txt_wordpress.Text)
+        Dim matched As Boolean = RegexObj.IsMatch(txt_wordpress.Text)
         Dim RtValue As Boolean
-        If strValue = True Then
+        If matched = True Then
             If txt_wordpress.Text.Equals(RegexObj.Match(txt_wordpress.Text).ToString) = False Then
                 MessageBox.Show("Invalid Email Address!") : RtValue = False
             Else
@@ -154,7 +154,7 @@ L0:
     End Function
 
 
-    Private Sub Button9_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles btn_findonwebpage.Click
+    Private Sub btn_findonwebpage_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_findonwebpage.Click
 
 
         clear_tabs()
@@ -194,7 +194,7 @@ L0:
 
     End Sub
 
-    Private Sub btn_online_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles btn_online.Click
+    Private Sub btn_online_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_online.Click
         btn_offline.Visible = False
         btn_online.Visible = False
         Label25.Visible = False
@@ -287,7 +287,7 @@ L0:
 
     End Sub
 
-    Private Sub Button9_Click_2(ByVal sender As Object, ByVal e As EventArgs) Handles Button9.Click
+    Private Sub Button9_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button9.Click
         Dim index As Integer
         If Me.list_products.SelectedIndex = -1 Then
         ElseIf Me.list_products.SelectedIndex > 0 Then

@@ -5,7 +5,6 @@ Public Class search
         Dim words As String()
         Dim delimiter As String
         Dim textbuf As String = ""
-        Dim counter1 As Integer = 0
         Dim searchresult As String = ""
         delimiter = "|"
 
