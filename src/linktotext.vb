@@ -36,36 +36,4 @@ Public Class linktotext
         Form1.Button8.PerformClick()
 
     End Sub
-
-    Partial Public Class TextLinkOptions
-
-        Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-            Form1.textlink_cancel.Text = "true"
-            Close()
-        End Sub
-
-        Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
-            Form1.textlink_cancel.Text = "false"
-            If textlink_inc_prodnum.Checked = True Then
-                Form1.textlink_inc_prodnum.Checked = True
-            Else
-                Form1.textlink_inc_prodnum.Checked = False
-            End If
-            If textlink_inc_price.Checked = True Then
-                Form1.textlink_inc_price.Checked = True
-            Else
-                Form1.textlink_inc_price.Checked = False
-            End If
-            If chk_textnewtab.Checked = True Then
-                Form1.chk_textnewtab.Checked = True
-                Form1.chk_textsametab.Checked = False
-            Else
-                Form1.chk_textsametab.Checked = True
-                Form1.chk_textnewtab.Checked = False
-            End If
-            Close()
-            Form1.Button8.PerformClick()
-
-        End Sub
-    End Class
 End Class
