@@ -190,7 +190,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btn_uploadgo_Click(sender As Object, e As EventArgs) Handles btn_uploadgo.Click
         Dim filetoupload As String
-        Dim fviafile As String = "C:\stampinup\ftpverify.dat"
+        Dim verifyfile As String = "C:\stampinup\ftpverify.dat"
         Dim upserver As String
         Dim upusername As String
         Dim uppassword As String
@@ -208,7 +208,7 @@ Partial Public Class Form1
         My.Computer.FileSystem.WriteAllText("C:\stampinup\ftpverify.dat", "ftpverify", False)
 
         Try
-            My.Computer.Network.UploadFile(fviafile, upserver & "ftpverify.dat", upusername, uppassword)
+            My.Computer.Network.UploadFile(verifyfile, upserver & "ftpverify.dat", upusername, uppassword)
         Catch ex As Exception
             MsgBox("Your login information is incorrect.  You must correct it.")
             GoTo skipftpverify

@@ -1,4 +1,4 @@
-' Text links (J8), the product table without a server (J9) and the hidden create buttons (J16).
+' Text links, the product table without a server and the hidden create buttons.
 Public Class LinkTests
     Private Const InkPad As String = "123456:  9.95: 8.50: 7.00: Ink Pad"
     Private Const Paper As String = "654321:  4.50: 4.50: : Paper"

@@ -1,5 +1,5 @@
-' Picking a mode (J2), saving and loading the login data (J3, J4), the credential buttons (J5) and
-' Continue without a server (J6).
+' Picking a mode, saving and loading the login data, the credential buttons and
+' Continue without a server.
 Public Class LoginTests
     Friend Const FtpAddress As String = "ftp://127.0.0.1:2121/"
     Private Const Saved As String = "Login information successfully saved"

@@ -1,5 +1,5 @@
-' The product list (J7), the catalog search (J10), grabbing items from a web page (J11) and the
-' range scan (J15), against the store stand-in.
+' The product list, the catalog search, grabbing items from a web page and the
+' range scan, against the store stand-in.
 Public Class ProductListTests
     Private Const PadLine As String = "119868:  9.95: 8.50: 7.00: Classic Stampin' Pad"
     Private Const SnipsLine As String = "131844:  5.50: 4.75: : Paper Snips"

@@ -1,5 +1,5 @@
-' The jobs that use the FTP and SMTP servers: Continue with a server (J6), the product table's
-' pictures (J9), uploading other files (J12) and the public calls (J17).
+' The jobs that use the FTP and SMTP servers: Continue with a server, the product table's
+' pictures, uploading other files and the public calls.
 Public Class ServerTests
     Private Shared ReadOnly FtpFolder As String = Path.Combine(Ui.Work, "ftp")
 

@@ -1,4 +1,4 @@
-' The feedback window (J13) and the background picture (J14).
+' The feedback window and the background picture.
 Public Class WindowTests
 
     <Fact>
