@@ -3,7 +3,9 @@
 ' Mono.WebKit.WebBrowser. It renders nothing: it fetches the page, keeps its final address and
 ' text, and raises the load events. Visual Basic cannot declare IWebBrowser's CreateNewWindow event
 ' (its delegate returns a value), so the engine and its page answer the interfaces through
-' remoting proxies; calls the program never makes throw NotSupportedException.
+' remoting proxies; calls the program never makes throw NotSupportedException. When the process
+' ends, the control that subscribed to the engine's events is kept from being finalized, as its
+' finalizer's Shutdown call can then no longer pass through the proxy.
 Imports System.IO
 Imports System.Net
 Imports System.Runtime.Remoting
@@ -35,9 +37,11 @@ Namespace Mono.WebKit
 
         Private ReadOnly handlers As New Dictionary(Of String, [Delegate])
         Private page As Object = New Page("about:blank", "").GetTransparentProxy()
+        Private owner As Object
 
         Public Sub New(serverType As Type)
             MyBase.New(serverType, GetType(IWebBrowser), GetType(INavigation))
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If owner IsNot Nothing Then GC.SuppressFinalize(owner)
         End Sub
 
         Protected Overrides Function Answer(name As String, args As Object()) As Object
@@ -58,6 +62,7 @@ Namespace Mono.WebKit
             End Select
             If name.StartsWith("add_") Then
                 Dim key = name.Substring(4)
+                owner = CType(args(0), [Delegate]).Target
                 handlers(key) = [Delegate].Combine(If(handlers.ContainsKey(key), handlers(key), Nothing), CType(args(0), [Delegate]))
                 Return Nothing
             ElseIf name.StartsWith("remove_") Then
