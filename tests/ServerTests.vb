@@ -33,8 +33,8 @@ Public Class ServerTests
         Assert.Equal("ftpverify", File.ReadAllText(verify))
     End Sub
 
-    ' Five pictures: a program may hold two connections to one server unless its settings allow
-    ' more (App.config, which the test project takes as its own), and GetImage keeps each open.
+    ' Five pictures: a program holds at most two connections to one server, so a picture whose
+    ' response GetImage left open would stall the third.
     <Fact>
     Public Sub ProductTableWithServerFetchesEachPictureAndUploadsIt()
         Dim numbers = {"119868", "126185", "131844", "133773", "138323"}
